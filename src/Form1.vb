@@ -45,7 +45,7 @@ Public Class Form1
         If txtNameP <> "" Then
             ' A Bit source takes two macro arguments, to match MacroPar.
             If P = 0 Then
-                LineStr = "    MOVE" & "?" & "T" & DestLetter(cmbP) & " r" & txtNameP & "m, b" & txtNameP & "m, _" & txtNameP & ", _" & txtNameP & vbCrLf
+                LineStr = "    MOVE" & "?" & "T" & DestLetter(cmbP) & " r" & txtNameP & "m, b" & txtNameP & "m, _" & txtNameP & vbCrLf
             ElseIf P = 5 Then
                 bEndCOLONOutput = True
                 LineStr = LineStr & "    Local TheString, OverStr" & vbCrLf

@@ -57,7 +57,7 @@ Public Class Form1Tests
 
     <Fact>
     Public Sub BitStringAndLabelSourcesWriteTheirOwnMoves()
-        Assert.Equal(Header & Macro("FOO?T Macro rAm, bAm" & vbCrLf & "    MOVE?TB rAm, bAm, _A, _A" & vbCrLf &
+        Assert.Equal(Header & Macro("FOO?T Macro rAm, bAm" & vbCrLf & "    MOVE?TB rAm, bAm, _A" & vbCrLf &
             "    L?CALL _LFOO") & "ENDASM", Output("A:Byte:0"))
         Assert.Equal(Header & Macro("FOO?S Macro Am" & vbCrLf & "    Local TheString, OverStr" & vbCrLf &
             "    GOTO OverStr " & vbCrLf & "TheString" & vbCrLf & "    data Am, 0" & vbCrLf & "OverStr" & vbCrLf &
