@@ -3,7 +3,7 @@ Public Class Form1
     ''' Records whether any of the five parameters of the current macro was a String, so that bLine
     ''' 5 can choose the _StringOut call.
     ''' </summary>
-    Private bEndCOLONOutput As Boolean
+    Private bStringOut As Boolean
 
     ''' <summary>
     ''' No is the item index in the chkLstInput lists. Bit, Byte, Word, Long, Const, String and
@@ -39,7 +39,7 @@ Public Class Form1
     ''' </summary>
     Private Function CreateMove(txtNameP As String, P As Byte, cmbP As String, bLine As Byte) As String
         If bLine = 1 Then
-            bEndCOLONOutput = False
+            bStringOut = False
         End If
         Dim LineStr As String = ""
         If txtNameP <> "" Then
@@ -47,7 +47,7 @@ Public Class Form1
             If P = 0 Then
                 LineStr = "    MOVE" & "?" & "T" & DestLetter(cmbP) & " r" & txtNameP & "m, b" & txtNameP & "m, _" & txtNameP & vbCrLf
             ElseIf P = 5 Then
-                bEndCOLONOutput = True
+                bStringOut = True
                 LineStr = LineStr & "    Local TheString, OverStr" & vbCrLf
                 LineStr = LineStr & "    GOTO OverStr " & vbCrLf
                 LineStr = LineStr & "TheString" & vbCrLf
@@ -64,7 +64,7 @@ Public Class Form1
             End If
         End If
         If bLine = 5 Then
-            If Not bEndCOLONOutput Then
+            If Not bStringOut Then
                 LineStr = LineStr & "    L" & "?CALL " & "_L" & txtUserCommand.Text & vbCrLf
             Else
                 LineStr = LineStr & "    L" & "?CALL " & "_L" & txtUserCommand.Text & "_StringOut" & vbCrLf
